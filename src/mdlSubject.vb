@@ -1,6 +1,6 @@
 Option Explicit On
 
-Module mdlSubject
+Public Module mdlSubject
 
 #Region "科目に関する定数"
     ''' <summary>
